@@ -1,5 +1,8 @@
 Public Class Form1
 
+    ' The last second that the slots were checked against.
+    Private Checked As Date = Now
+
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = My.Settings.Time1
         TextBox11.Text = My.Settings.sound1
@@ -69,5 +72,29 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Holidays.ShowDialog()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Every second since the last tick is checked once, so a late tick skips no time and
+        ' rings none twice. Times are written as New Time's example, whatever the locale.
+        Do While Checked.AddSeconds(1) <= Now
+            Checked = Checked.AddSeconds(1)
+            If My.Settings.Holidays = "1" Then Continue Do
+            Dim Time As String = Checked.ToString("h:mm:ss tt", System.Globalization.CultureInfo.InvariantCulture)
+            If TextBox1.Text = Time Then My.Computer.Audio.Play(TextBox11.Text)
+            If TextBox2.Text = Time Then My.Computer.Audio.Play(TextBox12.Text)
+            If TextBox3.Text = Time Then My.Computer.Audio.Play(TextBox13.Text)
+            If TextBox4.Text = Time Then My.Computer.Audio.Play(TextBox14.Text)
+            If TextBox5.Text = Time Then My.Computer.Audio.Play(TextBox15.Text)
+            If TextBox6.Text = Time Then My.Computer.Audio.Play(TextBox16.Text)
+            If TextBox7.Text = Time Then My.Computer.Audio.Play(TextBox17.Text)
+            If TextBox8.Text = Time Then My.Computer.Audio.Play(TextBox18.Text)
+            If TextBox9.Text = Time Then My.Computer.Audio.Play(TextBox19.Text)
+            If TextBox10.Text = Time Then My.Computer.Audio.Play(TextBox20.Text)
+            If TextBox21.Text = Time Then My.Computer.Audio.Play(TextBox25.Text)
+            If TextBox22.Text = Time Then My.Computer.Audio.Play(TextBox26.Text)
+            If TextBox23.Text = Time Then My.Computer.Audio.Play(TextBox27.Text)
+            If TextBox24.Text = Time Then My.Computer.Audio.Play(TextBox28.Text)
+        Loop
     End Sub
 End Class

@@ -38,20 +38,38 @@ Friend Module Ui
         Next
     End Sub
 
-    ' Each test runs on a thread of its own, where every form's default instance is new.
-    Sub Run(Test As Action)
-        Dim Failure As Exception = Nothing
+    ' The tests run one after another on one thread, as the program runs its windows on one.
+    Private ReadOnly Tests As New Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly Worker As Threading.Thread = StartWorker()
+
+    Private Function StartWorker() As Threading.Thread
         Dim Thread As New Threading.Thread(Sub()
-                                               Try
+                                               For Each Test In Tests.GetConsumingEnumerable()
                                                    Test()
-                                               Catch ex As Exception
-                                                   Failure = ex
-                                               End Try
+                                               Next
                                            End Sub)
         Thread.IsBackground = True
         Thread.SetApartmentState(Threading.ApartmentState.STA)
         Thread.Start()
-        If Not Thread.Join(30000) Then Throw New TimeoutException("A form or message box was left open.")
+        Return Thread
+    End Function
+
+    ' Runs a test, then drops the forms that it opened: the next test gets new default instances.
+    Sub Run(Test As Action)
+        Dim Failure As Exception = Nothing
+        Dim Done As New Threading.ManualResetEventSlim()
+        Tests.Add(Sub()
+                      Try
+                          Test()
+                      Catch ex As Exception
+                          Failure = ex
+                      End Try
+                      GoTimer.My.MyProject.Forms.Form1 = Nothing
+                      GoTimer.My.MyProject.Forms.New_Time = Nothing
+                      GoTimer.My.MyProject.Forms.Holidays = Nothing
+                      Done.Set()
+                  End Sub)
+        If Not Done.Wait(30000) Then Throw New TimeoutException("A form or message box was left open.")
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
