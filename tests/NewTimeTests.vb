@@ -41,7 +41,7 @@ Public Class NewTimeTests
                    ShowEmptyForm1()
                    New_Time.Show()
                    For Each Entry In {({"", "bell.wav"}), ({"12:15:00 PM", ""})}
-                       Dim Shown As Boolean
+                       Dim Shown As Boolean = False
                        Ui.Later(Sub() Shown = Ui.Close("ERROR"))
                        Enter(Entry(0), Entry(1))
                        Assert.True(Shown)
