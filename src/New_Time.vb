@@ -66,7 +66,7 @@ Public Class New_Time
         Me.Close()
     End Sub
 
-    Public Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewTime.TextChanged
+    Public Sub NewTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewTime.TextChanged
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
